@@ -28,6 +28,11 @@ namespace AxEASYEXIFLib {
             return retVal;
         }
         
+        // No ActiveX is hosted here: the EASYEXIFLib class is attached as the ocx instead of a window.
+        protected override void CreateHandle() {
+            this.ocx = new EASYEXIFLib.ExifCtlClass();
+        }
+        
         protected override void AttachInterfaces() {
             try {
                 this.ocx = ((EASYEXIFLib.IExifCtl)(this.GetOcx()));

@@ -62,7 +62,7 @@ Friend Class Frm_拡大画像
 		
 		Me.Text = 画像
 		ToolTip1.SetToolTip(Img, 画像)
-		Img.Image = Bitmap.FromFile(画像)
+		Img.Image = Bitmap.FromFile(画像.Replace("\", IO.Path.DirectorySeparatorChar))
 		
 	End Sub
 	

@@ -70,7 +70,7 @@ Friend Class Frm_thumbnail
 			Img_thumbnail(i).Image = Nothing
 			Img_thumbnail(i).Tag = ""
 			If lng画像No <= 画像枚数 Then
-				Img_thumbnail(i).Image = System.Drawing.Image.FromFile(Files(lng画像No, 1) & "\" & Files(lng画像No, 2))
+				Img_thumbnail(i).Image = System.Drawing.Image.FromFile((Files(lng画像No, 1) & "\" & Files(lng画像No, 2)).Replace("\", IO.Path.DirectorySeparatorChar))
 				ToolTip1.SetToolTip(Img_thumbnail(i), Files(lng画像No, 1) & "\" & Files(lng画像No, 2))
 				Img_thumbnail(i).Tag = lng画像No
 				Lbl画像No(i).Text = " " & lng画像No.ToString() & " "

@@ -278,7 +278,7 @@ Friend Class Frm_スライドショー
 		picMain.Height = CInt(tmpH * tmpS)
 		picMain.Width = CInt(tmpW * tmpS)
 		
-		picMain.Load(Files(lng画像No, (1)) & "\" & Files(lng画像No, (2)))
+		picMain.Load((Files(lng画像No, (1)) & "\" & Files(lng画像No, (2))).Replace("\", IO.Path.DirectorySeparatorChar))
 		
 		If picMain.Image Is Nothing Then
 			pic表示Err.Visible = True

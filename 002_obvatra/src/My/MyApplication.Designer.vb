@@ -6,5 +6,8 @@ Namespace My
     
     Partial Friend Class MyApplication
         
+        Protected Overrides Sub OnCreateMainForm()
+            Me.MainForm = Global.obvatra.Frm_Main
+        End Sub
     End Class
 End Namespace
