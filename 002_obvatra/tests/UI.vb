@@ -69,9 +69,9 @@ Module UI
 		Loop
 	End Sub
 
-	' A click of the mouse on the control, or a double click.
-	Sub クリック(ByVal c As Control, Optional ByVal 二度 As Boolean = False)
-		GetType(Control).GetMethod(If(二度, "OnDoubleClick", "OnClick"), Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+	' A click of the mouse on the control.
+	Sub クリック(ByVal c As Control)
+		GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
 	End Sub
 
 	' The text of a MsgBox form: its labels and what it draws itself.
