@@ -42,6 +42,6 @@ Friend Class Frm_登録
         "以後、このメッセージは表示されなくなります。"
     End Sub
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
-        System.Diagnostics.Process.Start("https://sw.vector.co.jp/swreg/step1.reserve?srno=YOUR_PRODUCT_ID")
+        Call ShellExecute(Me.Handle.ToInt32, vbNullChar, "https://sw.vector.co.jp/swreg/step1.reserve?srno=YOUR_PRODUCT_ID", "open", vbNullChar, 5)
     End Sub
 End Class

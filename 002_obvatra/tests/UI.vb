@@ -45,12 +45,13 @@ Module UI
 	End Sub
 
 	' Opens the main window as a trial user does, with the settings file of the folder; gives the
-	' dialog that the licence check showed.
-	Function メイン画面を開く(ByVal dir As String) As Form
+	' dialog that the licence check showed, after the action (if any) on it.
+	Function メイン画面を開く(ByVal dir As String, Optional ByVal 試用の前に As Action(Of obvatra.Frm_登録) = Nothing) As Form
 		ChDir(dir)
 		Dim 登録画面 As Form = Nothing
 		UI.応答(Sub(f)
 					登録画面 = f
+					試用の前に?.Invoke(CType(f, obvatra.Frm_登録))
 					CType(f, obvatra.Frm_登録).Command1.PerformClick()
 				End Sub)
 		Dim 読込済み = False

@@ -59,4 +59,23 @@ Public Class 起動Tests
 				End Sub)
 	End Sub
 
+	<Fact>
+	Sub リンクは購入ページをブラウザに渡し登録画面は開いたまま()
+		Dim dir = 一時フォルダ()
+		Dim 記録 = Path.Combine(dir, "url.txt")
+		Dim 購入ページ = "https://sw.vector.co.jp/swreg/step1.reserve?srno=YOUR_PRODUCT_ID"
+		File.WriteAllText(Path.Combine(dir, "browser.sh"), "printf '%s' ""$1"" > """ & 記録 & """" & vbLf)
+		Environment.SetEnvironmentVariable("BROWSER", "sh " & Path.Combine(dir, "browser.sh"))
+		UI.実行(Sub()
+					Dim 開いたまま = False
+					UI.メイン画面を開く(dir, Sub(登録画面)
+											 GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(登録画面.LinkLabel1, {New LinkLabelLinkClickedEventArgs(登録画面.LinkLabel1.Links(0))})
+											 UI.待つ(Function() File.Exists(記録) AndAlso File.ReadAllText(記録) = 購入ページ)
+											 開いたまま = 登録画面.Visible
+										 End Sub)
+					Assert.Equal(購入ページ, File.ReadAllText(記録))
+					Assert.True(開いたまま)
+				End Sub)
+	End Sub
+
 End Class
