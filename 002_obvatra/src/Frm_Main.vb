@@ -104,6 +104,8 @@ Friend Class Frm_Main
 		' The search dialog sets 画像枚数: above zero means files were found, below zero means the
 		' search was cancelled, and zero means no match.
 		Frm_検索.ShowDialog()
+		' A new instance for each search, so that its Activated (which starts the scan) is raised again.
+		Frm_検索.Dispose()
 
 		If 画像枚数 > 0 Then
 			' The form is hidden rather than closed, so FormClosed and its settings write do not
