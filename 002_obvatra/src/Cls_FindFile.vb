@@ -160,6 +160,8 @@ Friend Class Cls_FindFile
         ' FindNextFile returns zero when nothing more is found, which empties the name and stops
         ' iteration.
         mstrFilename = IIf(FindNextFile(hfind, tWFD) = 0, "", StripTerminator(tWFD.cFileName))
+        ' The handle is closed as soon as the search ends, not when the object is collected.
+        If mstrFilename = "" Then CloseHandle()
     End Sub
 
 #End Region

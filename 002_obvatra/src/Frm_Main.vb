@@ -90,7 +90,8 @@ Friend Class Frm_Main
 			Txt_File.Text = "*.*"
 		End If
 
-		If Trim(Txt_最大枚数.Text) = "" Then
+		' Above 9999, the last row of Files, the count falls back to 9999 as the INI read does.
+		If Trim(Txt_最大枚数.Text) = "" OrElse CDbl(Txt_最大枚数.Text) > 9999 Then
 			最大画像枚数 = 9999
 		Else
 			最大画像枚数 = CShort(Txt_最大枚数.Text)
@@ -464,6 +465,9 @@ EXIT_TITLE:
 		Chk_情報表示.CheckState = System.Windows.Forms.CheckState.Checked
 
 		Chk_ランダム.CheckState = System.Windows.Forms.CheckState.Unchecked
+		Chk_超高速.CheckState = System.Windows.Forms.CheckState.Unchecked
+		Chk_縮小.CheckState = System.Windows.Forms.CheckState.Unchecked
+		Chk_拡大.CheckState = System.Windows.Forms.CheckState.Unchecked
 
 		Chk_jpg.CheckState = System.Windows.Forms.CheckState.Checked
 		Chk_gif.CheckState = System.Windows.Forms.CheckState.Checked
@@ -479,6 +483,7 @@ EXIT_TITLE:
 		Txt_開始日時.Text = ""
 		Txt_終了日時.Text = ""
 		Txt_最大枚数.Text = "9999"
+		Txt_拡大倍率Max.Text = "10"
 
 		Lbl_COLOR.BackColor = System.Drawing.ColorTranslator.FromOle(Col)
 

@@ -285,6 +285,8 @@ L01:
         If Dir(strWorkDB, FileAttribute.Normal) <> "" Then
             System.IO.File.Delete(strWorkDB)
         End If
+        ' GetTempFileName made this empty file to hold the name.
+        System.IO.File.Delete(System.IO.Path.ChangeExtension(strWorkDB, Nothing))
     End Sub
 
     ''' <summary>
@@ -296,6 +298,7 @@ L01:
         Dim c As Short
         Dim strW As String
         strW = str日付文字列.Trim
+        If strW = "" Then Return strW
 
         i = 0
         c = 0

@@ -67,6 +67,7 @@ Friend Class Frm_thumbnail
 		
 		For i = 1 To 20
 			lng画像No = lng先頭画像No + (i - 1)
+			If Not Img_thumbnail(i).Image Is Nothing Then Img_thumbnail(i).Image.Dispose()
 			Img_thumbnail(i).Image = Nothing
 			Img_thumbnail(i).Tag = ""
 			If lng画像No <= 画像枚数 Then

@@ -157,8 +157,8 @@ Exit_Proc:
         iSt.Width = FHeader(21) * 256 * 256 * 256 + FHeader(20) * 256 * 256 _
                   + FHeader(19) * 256 + FHeader(18)
         '高さ
-        iSt.Height = FHeader(25) * 256 * 256 * 256 + FHeader(24) * 256 * 256 _
-                  + FHeader(23) * 256 + FHeader(22)
+        ' A top-down bitmap stores its height negative.
+        iSt.Height = Math.Abs(BitConverter.ToInt32(FHeader, 22))
         'カラー情報
         iSt.BPP = FHeader(29) * 256 + FHeader(28)
 
@@ -192,7 +192,7 @@ Exit_Proc:
         FileGet(fnum, Fheader)
         FileClose(fnum)
 
-        If Fheader(0) <> Asc("G") Or Fheader(1) <> Asc("I") And _
+        If Fheader(0) <> Asc("G") Or Fheader(1) <> Asc("I") Or _
                         Fheader(2) <> Asc("F") Then
             iSt.Image = ImageType.imageUnknown
             GoTo Exit_Proc

@@ -55,8 +55,9 @@ Module SampleRecycleBin
 
         rt = SHFileOperation(ShOP)
 
-        ' Only a zero result counts as success.
-        If rt = 0 Then
+        ' Only a zero result with nothing aborted counts as success; a declined prompt also returns
+        ' zero.
+        If rt = 0 And Not ShOP.fAnyOperationsAborted Then
             Return True
         Else
             Return False

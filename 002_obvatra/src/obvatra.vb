@@ -59,12 +59,12 @@ Friend Class Frm_スライドショー
 	
 	
 	Private Sub cmd_startstop_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Cmd_StartStop.Click
-		' A dblSec2 of 0 means stopped. Start reads the fast checkbox on Frm_Main, not the one on
-		' this form.
+		' A dblSec2 of 0 means stopped. Start reads the fast checkbox on this form, which Load set from
+		' the one on Frm_Main.
 		If dblSec2 = 0 Then
 			Cmd_StartStop.Text = "Stop [Z]"
 			
-			If Frm_Main.Chk_超高速.CheckState = System.Windows.Forms.CheckState.Checked Then
+			If Me.Chk_超高速.CheckState = System.Windows.Forms.CheckState.Checked Then
 				dblSec2 = 0.001
 				
 			Else

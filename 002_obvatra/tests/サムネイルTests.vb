@@ -27,8 +27,10 @@ Public Class サムネイルTests
 					Assert.Equal(Color.Black, f.Lbl画像No(1).BackColor)
 					Assert.EndsWith("【2】", f.Text)
 
+					Dim 前の画像 = f.Img_thumbnail(1).Image
 					GetType(ScrollBar).GetMethod("OnScroll", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.VSc_PageScroll, {New ScrollEventArgs(ScrollEventType.EndScroll, 2)})
 					Assert.Equal(" 6 ", f.Lbl画像No(1).Text)
+					Assert.Throws(Of ArgumentException)(Function() 前の画像.Width)
 					Assert.Equal(" 23 ", f.Lbl画像No(18).Text)
 					Assert.Equal("   ", f.Lbl画像No(19).Text)
 					Assert.Null(f.Img_thumbnail(19).Image)

@@ -56,6 +56,14 @@ Public Class スライドショーTests
 					Assert.Equal(New Size(2000, 1000), f.picMain.Size)
 					f.ショートカットキー(Asc("A"))
 					Assert.Equal(1, f.lng画像No)
+
+					f.Chk_超高速.CheckState = CheckState.Checked
+					f.ショートカットキー(Asc("z"))
+					Assert.False(f.Timer1.Enabled)
+					f.ショートカットキー(Asc("Z"))
+					Assert.Equal("Stop [Z]", f.Cmd_StartStop.Text)
+					Assert.True(f.Timer1.Enabled)
+					Assert.Equal(1, f.Timer1.Interval)
 				End Sub)
 	End Sub
 
@@ -109,6 +117,10 @@ Public Class スライドショーTests
 					   Return String.Join(" ", r.Image, r.Width, r.Height, r.BPP)
 				   End Function
 		Assert.Equal("imageBMP 30 20 32", 読む("a.bmp", ImageFormat.Bmp))
+		Dim 上から = File.ReadAllBytes(Path.Combine(dir, "a.bmp"))
+		BitConverter.GetBytes(-20).CopyTo(上から, 22)
+		File.WriteAllBytes(Path.Combine(dir, "top.bmp"), 上から)
+		Assert.Equal(20, obvatra.Mod_GetImageSize.GetImageSize(dir & "\top.bmp").Height)
 		Assert.Equal("imageGIF 30 20 1", 読む("a.gif", ImageFormat.Gif))
 		Assert.Equal("imageJPEG 30 20 24", 読む("a.jpg", ImageFormat.Jpeg))
 		Assert.StartsWith("imagePNG 30 20", 読む("a.png", ImageFormat.Png))

@@ -15,6 +15,10 @@ Public Class メイン画面Tests
 						.Txt_最大枚数.Text = "5"
 						.Lbl_COLOR.BackColor = Color.Red
 						.Chk_全画面表示.CheckState = CheckState.Unchecked
+						.Chk_超高速.CheckState = CheckState.Checked
+						.Chk_縮小.CheckState = CheckState.Checked
+						.Chk_拡大.CheckState = CheckState.Checked
+						.Txt_拡大倍率Max.Text = "3"
 						obvatra.Mod_共通.bln削除確認 = False
 						.Menu_初期値に戻す.PerformClick()
 						Assert.Equal("", obvatra.Mod_共通.Folder)
@@ -30,6 +34,9 @@ Public Class メイン画面Tests
 						Assert.Equal("9999", .Txt_最大枚数.Text)
 						Assert.Equal(0, ColorTranslator.ToOle(.Lbl_COLOR.BackColor))
 						Assert.True(.Chk_全画面表示.Checked)
+						Assert.False(.Chk_超高速.Checked OrElse .Chk_縮小.Checked OrElse .Chk_拡大.Checked)
+						Assert.True(.TrackBar1.Enabled)
+						Assert.Equal("10", .Txt_拡大倍率Max.Text)
 						Assert.True(obvatra.Mod_共通.bln削除確認)
 					End With
 				End Sub)

@@ -24,6 +24,7 @@ Public Class 検索Tests
 	<InlineData("日付", "a.jpg e.jpeg")>
 	<InlineData("再帰", "0.jpg a.jpg b.gif c.bmp d.dib e.jpeg")>
 	<InlineData("最大枚数", "a.jpg b.gif")>
+	<InlineData("最大枚数超過", "a.jpg b.gif c.bmp d.dib e.jpeg")>
 	<InlineData("降順", "e.jpeg d.dib c.bmp b.gif a.jpg")>
 	<InlineData("サイズ順", "b.gif a.jpg e.jpeg c.bmp d.dib")>
 	<InlineData("更新日時順 降順", "c.bmp e.jpeg a.jpg d.dib b.gif")>
@@ -43,6 +44,7 @@ Public Class 検索Tests
 								Case "日付" : .Txt_開始日時.Text = "2004/02/15" : .Txt_終了日時.Text = "2004/04/15"
 								Case "再帰" : .Chk_再帰検索.CheckState = CheckState.Checked
 								Case "最大枚数" : .Txt_最大枚数.Text = "2"
+								Case "最大枚数超過" : .Txt_最大枚数.Text = "40,000"
 								Case "降順" : .opt降順.Checked = True
 								Case "サイズ順" : .optサイズ.Checked = True
 								Case "更新日時順" : .opt更新日時.Checked = True
@@ -102,6 +104,7 @@ Public Class 検索Tests
 					Assert.Equal("2005/03/14 10:20:30", フォーム.Frm_検索.日付書式補正(" 2005:03:14 10:20:30 "))
 					Assert.Equal("12:30:00", フォーム.Frm_検索.日付書式補正("12:30:00"))
 					Assert.Equal("No Data", フォーム.Frm_検索.日付書式補正("No Data"))
+					Assert.Equal("", フォーム.Frm_検索.日付書式補正("   "))
 				End Sub)
 	End Sub
 
