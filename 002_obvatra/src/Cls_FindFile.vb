@@ -30,7 +30,7 @@ Friend Class Cls_FindFile
         Dim nFileSizeLow As Int32
         Dim dwReserved0 As Int32
         Dim dwReserved1 As Int32
-        <MarshalAs(UnmanagedType.ByValTStr, SizeConst:=MAX_PATH), VBFixedString(260)> Public cFileName As String
+        <MarshalAs(UnmanagedType.ByValTStr, SizeConst:=MAX_PATH), VBFixedString(MAX_PATH)> Public cFileName As String
         <MarshalAs(UnmanagedType.ByValTStr, SizeConst:=14), VBFixedString(14)> Public cAlternate As String
     End Structure
 
@@ -54,18 +54,18 @@ Friend Class Cls_FindFile
 
 #Region " コンストラクタ、デストラクタ "
     'コンストラクタ
-    Private Sub Class_Initialize_Renamed()
+    Private Sub Class_Initialize()
         hfind = INVALID_HANDLE_VALUE
     End Sub
     Sub New()
-        Class_Initialize_Renamed()
+        Class_Initialize()
     End Sub
     'デストラクタ
-    Private Sub Class_Terminate_Renamed()
+    Private Sub Class_Terminate()
         CloseHandle()
     End Sub
     Protected Overrides Sub Finalize()
-        Class_Terminate_Renamed()
+        Class_Terminate()
         MyBase.Finalize()
     End Sub
 #End Region
