@@ -36,10 +36,10 @@ Friend Class Frm_検索
     End Sub
 	
     Private Sub Frm_検索_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
-        On Error GoTo Err_Renamed
+        On Error GoTo Err_Load
         bln検索スタート = False
         Exit Sub
-Err_Renamed: 
+Err_Load: 
         MsgBox("Err.Number : " & Err.Number & vbCr & _
                "Err.Description : " & Err.Description & vbCr & _
                "Err.LastDllError : " & Err.LastDllError & vbCr & _
@@ -176,7 +176,7 @@ Err_Renamed:
 
         ' And binds tighter than Or, so each checkbox pairs only with its own extensions. Option
         ' Compare Text makes Like case-insensitive, so "a.jpg" matches "*.JPG".
-        If CShort(Frm_Main.Chk_jpg.CheckState) = 1 And strFileName Like "*.JPG" Or CShort(Frm_Main.Chk_jpg.CheckState) = 1 And strFileName Like "*.JPEG" Or CShort(Frm_Main.Chk_gif.CheckState) = 1 And strFileName Like "*.GIF" Or CShort(Frm_Main.Chk_bmp.CheckState) = 1 And strFileName Like "*.BMP" Or CShort(Frm_Main.Chk_dib.CheckState) = 1 And strFileName Like "*.DIB" Then
+        If Frm_Main.Chk_jpg.CheckState = CheckState.Checked And strFileName Like "*.JPG" Or Frm_Main.Chk_jpg.CheckState = CheckState.Checked And strFileName Like "*.JPEG" Or Frm_Main.Chk_gif.CheckState = CheckState.Checked And strFileName Like "*.GIF" Or Frm_Main.Chk_bmp.CheckState = CheckState.Checked And strFileName Like "*.BMP" Or Frm_Main.Chk_dib.CheckState = CheckState.Checked And strFileName Like "*.DIB" Then
             If strFileName Like Trim(Frm_Main.Txt_File.Text) Then
                 If Frm_Main.Txt_開始日時.Text <> "" Then
                     If 日付 < CDate(Frm_Main.Txt_開始日時.Text) Then GoTo L01
@@ -270,8 +270,8 @@ L01:
             '対象がディレクトリかどうかの判断
             If cFinder.IsDir = False Then
                 'ファイルの処理
-                ファイル処理(strPath, strName, cFinder.Size, System.IO.File.GetLastWriteTime(strPath & "\" & strName))
-            ElseIf CShort(Frm_Main.Chk_再帰検索.CheckState) = 1 Then
+                ファイル処理(strPath, strName, cFinder.Size, System.IO.File.GetLastWriteTime(strFullPath))
+            ElseIf Frm_Main.Chk_再帰検索.CheckState = CheckState.Checked Then
                 SearchDirectory(strFullPath)
             End If
         Loop
