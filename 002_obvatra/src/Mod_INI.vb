@@ -1,6 +1,4 @@
 Imports VB = Microsoft.VisualBasic
-Imports Microsoft.Win32
-Imports System.Runtime.InteropServices
 ''' <summary>
 ''' These are the ANSI kernel32 profile functions, so strings are passed as ANSI text.
 ''' </summary>
@@ -23,7 +21,7 @@ Module Mod_INI
                                                                                                   ByVal lpKeyName As String, _
                                                                                                   ByVal lpString As String, _
                                                                                                   ByVal lpFileName As String) As Integer
-    Function Y_SetINIValue(ByVal SecionName As String, _
+    Function Y_SetINIValue(ByVal SectionName As String, _
                          ByVal KeyName As String, _
                          ByVal DataValue As String, _
                          ByVal INIFile As String) As String
@@ -38,7 +36,6 @@ Module Mod_INI
         '*------------------------------------------------------------------------
 
         Dim ret As Integer
-        Dim Work_Str As String
 
         ' '=' would split key from value and brackets would read as a section header.
         ' Y_GetINIValue applies the same mapping, so keys match on write and read.
@@ -48,14 +45,13 @@ Module Mod_INI
 
         ' A nonzero return means success and zero means failure; the caller receives it as a
         ' string.
-        ret = WritePrivateProfileString(SecionName, KeyName, DataValue, INIFile)
-        Work_Str = ret
-        Return Work_Str
+        ret = WritePrivateProfileString(SectionName, KeyName, DataValue, INIFile)
+        Return ret
 
     End Function
 
 
-    Function Y_GetINIValue(ByVal SecionName As String, _
+    Function Y_GetINIValue(ByVal SectionName As String, _
                          ByVal KeyName As String, _
                          ByVal BufSize As Integer, _
                          ByVal INIFile As String) As String
@@ -73,7 +69,6 @@ Module Mod_INI
         Dim ret As Integer
         Dim Buf As String
         Dim DefVal As String
-        Dim Work_Str As String
 
         ' The API writes into this preallocated buffer. A value longer than BufSize - 1 characters
         ' is truncated.
@@ -84,10 +79,9 @@ Module Mod_INI
         ' A missing key or file yields "".
         DefVal = ""    'デフォルト値として長さ０で初期化
 
-        ret = GetPrivateProfileString(SecionName, KeyName, DefVal, Buf, BufSize, INIFile)
+        ret = GetPrivateProfileString(SectionName, KeyName, DefVal, Buf, BufSize, INIFile)
         ' The character count in ret is unused; EditBuf cuts at the first null instead.
-        Work_Str = EditBuf(Buf)
-        Return Work_Str
+        Return EditBuf(Buf)
 
     End Function
     ''' <summary>
