@@ -99,7 +99,7 @@ Friend Class Frm_Main
 
 		If Trim(Txt_拡大倍率Max.Text) = "" Then
 			' 10 is the same fallback that the INI read uses.
-			Txt_拡大倍率Max.Text = CStr(10)
+			Txt_拡大倍率Max.Text = "10"
 		End If
 
 		' The search dialog sets 画像枚数: above zero means files were found, below zero means the
@@ -175,7 +175,7 @@ EXIT_TITLE:
 	End Sub
 
 	Sub Menu_HomePage_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Menu_HomePage.Click
-		Call ShellExecute(Me.Handle.ToInt32, vbNullChar, "http://www.author-home.example/", "open", vbNullChar, 5)
+		Call ShellExecute(Me.Handle.ToInt32, vbNullChar, "http://www.author-home.example/", "open", vbNullChar, SW_SHOW)
 	End Sub
 
 	Public Sub Menu_バージョン情報_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Menu_バージョン情報.Click
@@ -224,10 +224,8 @@ EXIT_TITLE:
 		If strINI_FILE_NAME = "" Then Exit Sub
 
 		If Dir(strINI_FILE_NAME) <> "" Then
-			Dim varRet As Short
-			varRet = MsgBox(strINI_FILE_NAME & vbCr & vbCr & "は存在します。上書きしますか", MsgBoxStyle.Exclamation + MsgBoxStyle.YesNo)
-			' 6 is the Yes result; any other answer keeps the existing file.
-			If varRet <> 6 Then Exit Sub
+			' Any answer but Yes keeps the existing file.
+			If MsgBox(strINI_FILE_NAME & vbCr & vbCr & "は存在します。上書きしますか", MsgBoxStyle.Exclamation + MsgBoxStyle.YesNo) <> MsgBoxResult.Yes Then Exit Sub
 		End If
 
 		INI("W", strINI_FILE_NAME)
