@@ -30,12 +30,8 @@ Friend Class Frm_拡大画像
 	
 	
 	Private Sub Frm_拡大画像_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
-		Dim KeyCode As Short = eventArgs.KeyCode
-		Dim Shift As Short = eventArgs.KeyData \ &H10000
-		
-		' Asc(vbCr) is 13, the Enter key code; KeyPreview lets the form see it before the picture
-		' box.
-		If KeyCode = Asc(vbCr) Then Me.Close()
+		' KeyPreview lets the form see Enter before the picture box.
+		If eventArgs.KeyCode = Keys.Enter Then Me.Close()
 	End Sub
 	
 	

@@ -209,7 +209,7 @@ Exit_Proc:
         'カラー情報
         'GIFはパレット画像なので色数そのものでなく、
         'ビット数で指定される：最大値は 2^8=256色
-        iSt.BPP = CShort(Fheader(10) And &H7) + 1
+        iSt.BPP = (Fheader(10) And &H7) + 1
 
 Exit_Proc:
         GetGIFSize = iSt

@@ -242,8 +242,8 @@ Friend Class Frm_スライドショー
 		lbl件数表示.Refresh()
 		
 		'	情報表示更新
-		lbl情報1.Text = Files(lng画像No, (1))
-		lbl情報2.Text = Files(lng画像No, (2))
+		lbl情報1.Text = Files(lng画像No, 1)
+		lbl情報2.Text = Files(lng画像No, 2)
 		' Below 1024 bytes the size is shown in bytes, e.g. "1,023 B". Otherwise it is shown in
 		' KB, e.g. 2048 gives "2 KB".
 		lbl情報3.Text = IIf(Files(lng画像No, 3) < 1024, String.Format("{0:#,##0 B}", CDbl(Files(lng画像No, 3))), String.Format("{0:#,##0 KB}", Files(lng画像No, 3) / 1024))
@@ -258,17 +258,17 @@ Friend Class Frm_スライドショー
 		picMain.Image = Nothing
 		'	ImageからPictureBoxへの表示
 		
-		Dim tmpImageSize As Mod_GetImageSize.ImageSize = GetImageSize(Files(lng画像No, (1)) & "\" & Files(lng画像No, (2)), Mod_GetImageSize.ImageType.imageUnknown)
+		Dim tmpImageSize As Mod_GetImageSize.ImageSize = GetImageSize(Files(lng画像No, 1) & "\" & Files(lng画像No, 2), Mod_GetImageSize.ImageType.imageUnknown)
 		Dim tmpH As Double = tmpImageSize.Height '画像オリジナルの高さ
 		Dim tmpW As Double = tmpImageSize.Width '画像オリジナルの幅
 		Dim tmpS As Double = Mod_共通.縮尺計算(tmpH, tmpW, pan背景.Height, pan背景.Width)
 		
 		' Without shrink checked, a scale below 1 becomes 1. Without enlarge checked, a scale
 		' above 1 becomes 1. Otherwise the scale is capped at Txt_拡大倍率Max.
-		If Frm_Main.Chk_縮小.CheckState <> "1" And tmpS < 1 Then
+		If Frm_Main.Chk_縮小.CheckState <> System.Windows.Forms.CheckState.Checked And tmpS < 1 Then
 			tmpS = 1
 		End If
-		If Frm_Main.Chk_拡大.CheckState <> "1" And tmpS > 1 Then
+		If Frm_Main.Chk_拡大.CheckState <> System.Windows.Forms.CheckState.Checked And tmpS > 1 Then
 			tmpS = 1
 		ElseIf tmpS > CDbl(Frm_Main.Txt_拡大倍率Max.Text) Then
 			tmpS = CDbl(Frm_Main.Txt_拡大倍率Max.Text)
@@ -278,11 +278,11 @@ Friend Class Frm_スライドショー
 		picMain.Height = CInt(tmpH * tmpS)
 		picMain.Width = CInt(tmpW * tmpS)
 		
-		picMain.Load((Files(lng画像No, (1)) & "\" & Files(lng画像No, (2))).Replace("\", IO.Path.DirectorySeparatorChar))
+		picMain.Load((Files(lng画像No, 1) & "\" & Files(lng画像No, 2)).Replace("\", IO.Path.DirectorySeparatorChar))
 		
 		If picMain.Image Is Nothing Then
 			pic表示Err.Visible = True
-			Lbl_表示Err.Text = "表示できませんでした　：　" & Files(lng画像No, (1)) & "\" & Files(lng画像No, (2))
+			Lbl_表示Err.Text = "表示できませんでした　：　" & Files(lng画像No, 1) & "\" & Files(lng画像No, 2)
 			Lbl_表示Err.Visible = True
 		Else
 			' Centres the picture in the panel, e.g. (641 - 400) / 2 = 120.5, which CInt rounds to
@@ -340,7 +340,7 @@ Friend Class Frm_スライドショー
 	Public Sub 削除()
 		On Error GoTo Err_削除
 		
-		Call SampleRecycleBin.ごみ箱へ(Me.Handle.ToInt32, Files(lng画像No, (1)) & "\" & Files(lng画像No, (2)), Not bln削除確認)
+		Call SampleRecycleBin.ごみ箱へ(Me.Handle.ToInt32, Files(lng画像No, 1) & "\" & Files(lng画像No, 2), Not bln削除確認)
 		
 ' This label is also reached after a normal call, so the timer is re-enabled on both paths.
 Err_削除: 
@@ -355,7 +355,7 @@ Err_削除:
 		Timer1.Enabled = False
 		
 		If strファイル移動先(intキー) <> "" And Dir(strファイル移動先(intキー), FileAttribute.Directory) <> "" Then
-			Rename(Files(lng画像No, (1)) & "\" & Files(lng画像No, (2)), strファイル移動先(intキー) & IIf(Strings.Right(strファイル移動先(intキー), 1) = "\", "", "\") & Files(lng画像No, (2)))
+			Rename(Files(lng画像No, 1) & "\" & Files(lng画像No, 2), strファイル移動先(intキー) & IIf(Strings.Right(strファイル移動先(intキー), 1) = "\", "", "\") & Files(lng画像No, 2))
 		End If
 		
 Err_move: 
